@@ -118,7 +118,7 @@ Partial Class caixas
         Me.compara.FormattingEnabled = True
         Me.compara.Location = New System.Drawing.Point(514, 314)
         Me.compara.Name = "compara"
-        Me.compara.Size = New System.Drawing.Size(11, 4)
+        Me.compara.Size = New System.Drawing.Size(11, 18)
         Me.compara.TabIndex = 33
         '
         'Label17

@@ -248,7 +248,7 @@ Partial Class curvas
         Me.compara.FormattingEnabled = True
         Me.compara.Location = New System.Drawing.Point(474, 227)
         Me.compara.Name = "compara"
-        Me.compara.Size = New System.Drawing.Size(16, 4)
+        Me.compara.Size = New System.Drawing.Size(16, 18)
         Me.compara.TabIndex = 22
         '
         'compara2
@@ -256,7 +256,7 @@ Partial Class curvas
         Me.compara2.FormattingEnabled = True
         Me.compara2.Location = New System.Drawing.Point(478, 237)
         Me.compara2.Name = "compara2"
-        Me.compara2.Size = New System.Drawing.Size(16, 4)
+        Me.compara2.Size = New System.Drawing.Size(16, 18)
         Me.compara2.TabIndex = 23
         '
         'curvas

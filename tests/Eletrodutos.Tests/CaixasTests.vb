@@ -28,13 +28,8 @@ Public Class CaixasTests
 
     <Fact>
     Public Sub CancelRaisesTheFlagsAndLeavesTheAnswerAsItWas()
-        File.WriteAllText(Path.Combine(Folder, "resposta.cfg"), "earlier")
         Dim tela = Opened(Of caixas)()
-        Click(tela.Button2)
-        Assert.Equal({"1"}, CfgLines("cancela.cfg"))
-        Assert.Equal({"1"}, CfgLines("espera.cfg"))
-        Assert.Equal("earlier", File.ReadAllText(Path.Combine(Folder, "resposta.cfg")))
-        Assert.True(tela.IsDisposed)
+        CancelAndCheck(tela, tela.Button2)
     End Sub
 
     <Fact>

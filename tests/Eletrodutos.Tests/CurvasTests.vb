@@ -55,12 +55,7 @@ Public Class CurvasTests
 
     <Fact>
     Public Sub CancelRaisesTheFlagsAndLeavesTheAnswerAsItWas()
-        File.WriteAllText(Path.Combine(Folder, "resposta.cfg"), "earlier")
         Dim tela = Opened(Of curvas)()
-        Click(tela.Button2)
-        Assert.Equal({"1"}, CfgLines("cancela.cfg"))
-        Assert.Equal({"1"}, CfgLines("espera.cfg"))
-        Assert.Equal("earlier", File.ReadAllText(Path.Combine(Folder, "resposta.cfg")))
-        Assert.True(tela.IsDisposed)
+        CancelAndCheck(tela, tela.Button2)
     End Sub
 End Class

@@ -27,6 +27,16 @@ Module Helpers
         Return text.Substring(0, text.Length - 2).Split({vbCrLf}, StringSplitOptions.None)
     End Function
 
+    ' Cancel raises both flags, leaves resposta.cfg as it was and closes the screen.
+    Public Sub CancelAndCheck(tela As Form, cancel As Button)
+        File.WriteAllText(Path.Combine(Folder, "resposta.cfg"), "earlier")
+        Click(cancel)
+        Assert.Equal({"1"}, CfgLines("cancela.cfg"))
+        Assert.Equal({"1"}, CfgLines("espera.cfg"))
+        Assert.Equal("earlier", File.ReadAllText(Path.Combine(Folder, "resposta.cfg")))
+        Assert.True(tela.IsDisposed)
+    End Sub
+
     Public Sub SetDefaultWidth(largura As Object)
         Using conn As New SqliteConnection("Data Source=" & Path.Combine(Folder, "LORMETRA.sdf"))
             conn.Open()

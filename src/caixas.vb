@@ -309,7 +309,7 @@ Public Class caixas
             ComboBox2.Enabled = False
         End If
         ' The CD, CT, ED and ET shapes are offered only at 3/4". Their pictures and labels are
-        ' hidden for every other size.
+        ' hidden for every other size, and a shape already picked among them goes back to B.
         If ListBox2.Text = "3.4" Then
             PictureBox10.Visible = True
             PictureBox11.Visible = True
@@ -328,6 +328,7 @@ Public Class caixas
             Label15.Visible = False
             Label16.Visible = False
             Label17.Visible = False
+            If resposta = "CD" Or resposta = "CT" Or resposta = "ED" Or resposta = "ET" Then PictureBox1_Click(sender, e)
         End If
 
     End Sub

@@ -45,6 +45,13 @@ Public Class CaixasTests
         Assert.False(tela.ComboBox2.Visible)
         Click(tela.Button1)
         Assert.Equal("CD", CfgLines("resposta.cfg")(0))
+        Dim outra = Opened(Of caixas)()
+        outra.ListBox1.SelectedIndex = 1
+        Click(outra.PictureBox13)
+        outra.ListBox1.SelectedIndex = 2
+        Assert.True(outra.ComboBox2.Visible)
+        Click(outra.Button1)
+        Assert.Equal("B", CfgLines("resposta.cfg")(0))
     End Sub
 
     <Fact>

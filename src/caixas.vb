@@ -87,7 +87,7 @@ Public Class caixas
         Dim conn As New SqlCeConnection(Stringconexao)
         Dim dp As DataSet
         Dim item, item1 As String
-        Dim item2 As Integer
+        Dim quantidade As Integer
         Dim itemfinal As Integer
         Dim j As Integer
         Dim strsql As String
@@ -96,7 +96,7 @@ Public Class caixas
 
 
         dp = New DataSet
-        da = New SqlCeDataAdapter(strsql.ToString, conn)
+        da = New SqlCeDataAdapter(strsql, conn)
 
 
         '-------------------------------------------------------------------------------------
@@ -122,13 +122,13 @@ Public Class caixas
         If String.IsNullOrEmpty(compara.Text) = False Then
             item = compara.Text
 
-            item2 = ListBox3.Items.Count
+            quantidade = ListBox3.Items.Count
 
             ' Each assignment to ListBox3.SelectedIndex raises ListBox3_SelectedIndexChanged. That
             ' moves ListBox1, and through it ListBox2, ComboBox2 and the 3/4"-only pictures, so
             ' the whole form follows every step of this scan. Only the assignment after the loop
             ' is left standing.
-            For j = 0 To item2 - 1
+            For j = 0 To quantidade - 1
                 ListBox3.SelectedIndex = j
                 item1 = ListBox3.Text
 

@@ -26,7 +26,7 @@ Public Class curvas
     Dim valor As String
     dataSet = New DataSet
 
-    dataAdaptor = New SqlCeDataAdapter(strCommand.ToString(), cnn)
+    dataAdaptor = New SqlCeDataAdapter(strCommand, cnn)
     cnn.Open()
     dataAdaptor.Fill(dataSet, "Padrao") 'Collection name can be anything you want to keep as identifier
     cnn.Close()
@@ -40,24 +40,24 @@ Public Class curvas
     If Not String.IsNullOrEmpty(compara.Text) Then
 
         valor = compara.Text
-        Dim oi As Integer = ListBox2.Items.Count
-        Dim ri As Integer
-        Dim gi As Integer
+        Dim quantidade As Integer = ListBox2.Items.Count
+        Dim itemfinal As Integer
+        Dim j As Integer
         ' Each assignment fires ListBox2_SelectedIndexChanged, so outside BR mode ListBox1 follows
-        ' every step. The last matching index wins, and with no match ri stays 0. Example: LARGURA
-        ' "25" ends on index 2, which is 25 in ListBox2 and "1" in ListBox1.
-        For gi = 0 To (oi - 1)
-            ListBox2.SelectedIndex = gi
+        ' every step. The last matching index wins, and with no match itemfinal stays 0. Example:
+        ' LARGURA "25" ends on index 2, which is 25 in ListBox2 and "1" in ListBox1.
+        For j = 0 To (quantidade - 1)
+            ListBox2.SelectedIndex = j
             result = ListBox2.Text
             ' This is a plain text comparison, so LARGURA must read exactly like the item, e.g.
             ' "25", not "25.0".
             If result = valor Then
-                ri = gi
+                itemfinal = j
 
             End If
 
         Next
-        ListBox2.SelectedIndex = ri
+        ListBox2.SelectedIndex = itemfinal
     Else : ListBox2.SelectedIndex = 0
     End If
 
@@ -72,21 +72,21 @@ Public Class curvas
     If Not String.IsNullOrEmpty(compara2.Text) Then
 
         valor = compara2.Text
-        Dim oi As Integer = ComboBox1.Items.Count
-        Dim ri As Integer
-        Dim gi As Integer
+        Dim quantidade As Integer = ComboBox1.Items.Count
+        Dim itemfinal As Integer
+        Dim j As Integer
         ' The material must equal a ComboBox1 entry character for character; otherwise the first
         ' material is kept.
-        For gi = 0 To (oi - 1)
-            ComboBox1.SelectedIndex = gi
+        For j = 0 To (quantidade - 1)
+            ComboBox1.SelectedIndex = j
             result = ComboBox1.Text
             If result = valor Then
-                ri = gi
+                itemfinal = j
 
             End If
 
         Next
-        ComboBox1.SelectedIndex = ri
+        ComboBox1.SelectedIndex = itemfinal
 
     Else
         ComboBox1.SelectedIndex = 0
@@ -347,7 +347,7 @@ Public Class curvas
         ' resposta.cfg has four lines: code, ListBox1, ListBox2, material. For BR the third line
         ' is the reduced inch size; for every other code it is the hidden mm equivalent.
         arquivo.WriteLine(ListBox1.Text)
-        arquivo.WriteLine(ListBox2.Text) 'MEDIDA LISTBOX1
+        arquivo.WriteLine(ListBox2.Text) 'MEDIDA LISTBOX2
         arquivo.WriteLine(ComboBox1.Text) 'MATERIAL COMBO1
         arquivo.Close()
 
